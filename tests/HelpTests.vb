@@ -3,11 +3,11 @@ Public Class HelpTests
     Public Sub HelpRemembersTheTopicBetweenOpenings()
         Dim Main = NewMainWindow()
         Dim Shown As Integer = -1
-        ClickAndAnswer(Main.btnHelp, Sub()
+        Answer(AddressOf Main.btnHelp.PerformClick, Sub()
                                          Forms.frmHelp.lstTopic.SelectedIndex = 9
                                          Forms.frmHelp.btnClose.PerformClick()
                                      End Sub)
-        ClickAndAnswer(Main.btnHelp, Sub()
+        Answer(AddressOf Main.btnHelp.PerformClick, Sub()
                                          Shown = Forms.frmHelp.lstTopic.SelectedIndex
                                          Forms.frmHelp.btnClose.PerformClick()
                                      End Sub)
