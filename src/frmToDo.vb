@@ -231,6 +231,8 @@ Public Class frmToDo
     Private Sub btnFind_Click(sender As Object, e As EventArgs) Handles btnFind.Click
         ShowDialogOf(frmFind)
         If lblFind.Text <> "" Then
+            ' F3 and Delete work on the list at once.
+            lstToDo.Focus()
             Call FindNext()
         End If
     End Sub

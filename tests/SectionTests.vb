@@ -72,11 +72,14 @@ Public Class SectionTests
     <Fact>
     Public Sub FindSelectsTheNextMatchAndF3Repeats()
         Dim Main = NewMainWindow("Milk", "bread", "more milk")
+        Main.btnFind.Select() ' as a click on it does
         Answer(AddressOf Main.btnFind.PerformClick, Sub()
                                                         Forms.frmFind.txtFind.Text = "MILK"
                                                         Forms.frmFind.btnOK.PerformClick()
                                                     End Sub)
         Assert.Equal(0, Main.lstToDo.SelectedIndex)
+        ' F3 reaches the list only where it holds the focus.
+        Assert.Same(Main.lstToDo, Main.ActiveControl)
         Raise(Main.lstToDo, "OnKeyDown", New KeyEventArgs(Keys.F3))
         Assert.Equal(2, Main.lstToDo.SelectedIndex)
         Raise(Main.lstToDo, "OnKeyDown", New KeyEventArgs(Keys.F3))
