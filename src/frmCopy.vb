@@ -7,9 +7,10 @@ Public Class frmCopy
         Dim strCopy As String = "Copy all items in the " & frmToDo.lstToDo.Text
         strCopy = strCopy & " to the " & frmToDo.lblSection.Text
         lblCopy.Text = strCopy
-        ' The shared box is reset first, so unchecking the box at 149 restores "No prefix".
-        frmToDo.txtPrefix.Text = "No prefix"
-        txtPrefix.Text = frmToDo.txtPrefix.Text
+        ' The shared box says Cancel until OK passes the prefix on, so closing the window copies
+        ' nothing; unchecking the box restores "No prefix".
+        frmToDo.txtPrefix.Text = ""
+        txtPrefix.Text = "No prefix"
         Me.Show()
         btnOK.Focus()
     End Sub
@@ -31,7 +32,7 @@ Public Class frmCopy
             txtPrefix.Focus()
         Else
             txtPrefix.Enabled = False
-            txtPrefix.Text = frmToDo.txtPrefix.Text
+            txtPrefix.Text = "No prefix"
             btnOK.Focus()
         End If
     End Sub

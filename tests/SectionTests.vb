@@ -66,6 +66,8 @@ Public Class SectionTests
         Main.lstToDo.SelectedIndex = 0
         Answer(AddressOf Main.btnCopy.PerformClick, Sub() Forms.frmSection.btnCancel.PerformClick())
         Answer(AddressOf Main.btnCopy.PerformClick, PickSection(1), Sub() Forms.frmCopy.btnCancel.PerformClick())
+        ' closing the window is a Cancel too
+        Answer(AddressOf Main.btnCopy.PerformClick, PickSection(1), Sub() Forms.frmCopy.Close())
         Assert.Equal(Week, Items(Main))
     End Sub
 
