@@ -2,6 +2,8 @@ Public Class frmFind
 
     Private Sub frmFind_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtFind.Text = frmToDo.lblFind.Text
+        ' Empty until OK, so closing the window searches no more than Cancel does.
+        frmToDo.lblFind.Text = ""
     End Sub
     ''' <summary>
     ''' Setting the text in Load runs the empty check at once.

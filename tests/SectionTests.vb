@@ -97,6 +97,8 @@ Public Class SectionTests
                                                         Forms.frmFind.txtFind.Text = "eggs"
                                                         Forms.frmFind.btnOK.PerformClick()
                                                     End Sub, Sub() Caption = CloseMessageBox())
+        ' closing the window searches no more than Cancel does
+        Answer(AddressOf Main.btnFind.PerformClick, Sub() Forms.frmFind.Close())
         Assert.Equal("Find", Caption)
         Assert.Equal(-1, Main.lstToDo.SelectedIndex)
     End Sub
