@@ -22,9 +22,12 @@ Public Class frmToDo
 
     ''' <summary>
     ''' The dialogs close themselves with Dispose(), which under Mono leaves this window disabled.
+    ''' One closed with the window's close button is only hidden: disposed here, the next opening
+    ''' starts afresh.
     ''' </summary>
     Private Sub ShowDialogOf(Dialog As Form)
         Dialog.ShowDialog()
+        Dialog.Dispose()
         Enabled = True
     End Sub
 

@@ -27,6 +27,15 @@ Public Class SectionTests
         Assert.Equal(3, Main.lstToDo.SelectedIndex)
         Answer(AddressOf Main.btnSection.PerformClick, Sub() Forms.frmSection.btnCancel.PerformClick())
         Assert.Equal(3, Main.lstToDo.SelectedIndex)
+
+        ' after closing it with the window's close button, the next opening lists each heading once
+        Dim Listed As Integer
+        Answer(AddressOf Main.btnSection.PerformClick, Sub() Forms.frmSection.Close())
+        Answer(AddressOf Main.btnSection.PerformClick, Sub()
+                                                           Listed = Forms.frmSection.lstSection.Items.Count
+                                                           Forms.frmSection.btnCancel.PerformClick()
+                                                       End Sub)
+        Assert.Equal(2, Listed)
     End Sub
 
     <Fact>
