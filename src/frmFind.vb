@@ -5,9 +5,6 @@ Public Class frmFind
         ' Empty until OK, so closing the window searches no more than Cancel does.
         frmToDo.lblFind.Text = ""
     End Sub
-    ''' <summary>
-    ''' Setting the text in Load runs the empty check at once.
-    ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         frmToDo.lblFind.Text = txtFind.Text
         Me.Dispose()
@@ -17,6 +14,9 @@ Public Class frmFind
         frmToDo.lblFind.Text = ""
         Me.Dispose()
     End Sub
+    ''' <summary>
+    ''' Setting the text in Load runs the empty check at once.
+    ''' </summary>
     Private Sub txtFind_TextChanged(sender As Object, e As EventArgs) Handles txtFind.TextChanged
         If txtFind.Text = "" Then
             btnOK.Enabled = False
