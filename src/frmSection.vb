@@ -3,7 +3,7 @@ Public Class frmSection
         Dim i As Integer = 0
         Dim entry As String = ""
         '' loop through items adding listofsections
-        For i = 0 To frmToDo.lstToDo.Items.Count - 1 Step 1
+        For i = 0 To frmToDo.lstToDo.Items.Count - 1
             entry = frmToDo.lstToDo.Items(i)
             If Len(entry) >= 10 Then
                 ' Compares the last 8 characters, ignoring case; "Home Section:" (13 long) gives
