@@ -142,7 +142,7 @@ Public Class frmToDo
         Return True
     End Function
 
-    Private Sub btnUp_Click(sender As Object, e As EventArgs) Handles btnUp.Click, btnDown.Click
+    Private Sub btnArrow_Click(sender As Object, e As EventArgs) Handles btnUp.Click, btnDown.Click
         ' A click after a held button has already moved the item.
         If MoveRepeated = False Then
             MoveItem(If(sender Is btnUp, -1, 1))
@@ -150,7 +150,7 @@ Public Class frmToDo
         MoveRepeated = False
     End Sub
 
-    Private Sub btnUp_MouseDown(sender As Object, e As MouseEventArgs) Handles btnUp.MouseDown, btnDown.MouseDown
+    Private Sub btnArrow_MouseDown(sender As Object, e As MouseEventArgs) Handles btnUp.MouseDown, btnDown.MouseDown
         ' Held down, the button repeats the move, a little faster each time.
         Dim Delay As Double = 500
         MoveHeld = True
@@ -163,7 +163,7 @@ Public Class frmToDo
         Loop
     End Sub
 
-    Private Sub btnUp_MouseUp(sender As Object, e As MouseEventArgs) Handles btnUp.MouseUp, btnDown.MouseUp
+    Private Sub btnArrow_MouseUp(sender As Object, e As MouseEventArgs) Handles btnUp.MouseUp, btnDown.MouseUp
         MoveHeld = False
     End Sub
 
